@@ -1,0 +1,6 @@
+Public Class ThisAddIn
+
+    Private Sub ThisAddIn_Startup() Handles Me.Startup
+    End Sub
+
+End Class
