@@ -118,6 +118,7 @@ Partial Class frmAddContact
         'statusStrip
         '
         Me.statusStrip.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.statusStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.statusBar})
         Me.statusStrip.Location = New System.Drawing.Point(0, 416)
         Me.statusStrip.Name = "statusStrip"
         Me.statusStrip.Size = New System.Drawing.Size(402, 22)

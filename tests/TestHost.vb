@@ -15,6 +15,32 @@ Public Class DialogStep
     End Sub
 End Class
 
+''' <summary>The service stand-in, settings that point at it, and the host with the add-in, for one test.</summary>
+Public MustInherit Class AddInTest
+    Implements IDisposable
+    Protected server As fenmeFenServer.Server
+    Protected ReadOnly emailFolder As String = NewFolder()
+    Protected ReadOnly url As String
+    Protected ReadOnly app As Outlook.Application
+
+    Protected Sub New(Optional dataFile As String = Nothing)
+        url = StartServer(server, emailFolder, dataFile)
+        KeepSettings(url)
+        app = StartHost()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        CloseWindows()
+        server.Stop()
+    End Sub
+
+    ''' <summary>The folders of the emails that the stand-in kept for an account.</summary>
+    Protected Function Kept(accountRef As String) As String()
+        Dim folder = Path.Combine(emailFolder, accountRef)
+        Return If(Directory.Exists(folder), Directory.GetDirectories(folder), New String() {})
+    End Function
+End Class
+
 ''' <summary>Starts the service stand-in and the host with the add-in, and drives modal dialogs.</summary>
 Public Module TestHost
     Public Const CurrentUser As String = "Dana Lee <dana.lee@fendaza.example>"
@@ -86,6 +112,20 @@ Public Module TestHost
         Return window.RibbonBar.Controls.Cast(Of Control).Select(Function(c) c.Text).ToArray()
     End Function
 
+    Public Function Texts(list As ListBox) As String()
+        Return list.Items.Cast(Of Object).Select(Function(i) i.ToString()).ToArray()
+    End Function
+
+    ''' <summary>The account names in a list of accounts.</summary>
+    Public Function Names(list As ListBox) As String()
+        Return Texts(list).Select(Function(t) t.Split("<"c)(0).Trim()).ToArray()
+    End Function
+
+    ''' <summary>Raises a control's event as the user's mouse would (OnClick, OnDoubleClick, ...).</summary>
+    Public Sub Raise(control As Control, eventMethod As String, Optional args As EventArgs = Nothing)
+        control.GetType().GetMethod(eventMethod, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, {If(args, EventArgs.Empty)})
+    End Sub
+
     Public Sub Click(window As Outlook.OutlookWindow, label As String)
         CType(window.RibbonBar.Controls.Cast(Of Control).Single(Function(c) c.Text = label), Button).PerformClick()
     End Sub
@@ -94,7 +134,7 @@ Public Module TestHost
     Public Sub Drive(act As Action, ParamArray steps As DialogStep())
         Dim index = 0
         Dim failure As Exception = Nothing
-        Dim deadline = Date.Now.AddSeconds(30)
+        Dim deadline = Date.Now.AddSeconds(20)
         Dim timer As New Timer With {.Interval = 50}
         AddHandler timer.Tick,
             Sub()
@@ -134,6 +174,16 @@ Public Module TestHost
     ''' <summary>frmAddContact once its setup has run (its status bar shows the subject).</summary>
     Friend Function OnAddContact(act As Action(Of fendaZa.frmAddContact)) As DialogStep
         Return OnDialog(act, Function(f) f.statusBar.Text.StartsWith("Subject: "))
+    End Function
+
+    ''' <summary>The host's select-names dialog: act gets its text box and the dialog.</summary>
+    Public Function NamesDialog(act As Action(Of TextBox, Form)) As DialogStep
+        Return New DialogStep(Function(f) f.Name = "SelectNames", Sub(f) act(f.Controls.OfType(Of TextBox).Single(), f))
+    End Function
+
+    ''' <summary>frmSearch once its setup has listed the mail's recipients.</summary>
+    Friend Function OnSearch(act As Action(Of fendaZa.frmSearch)) As DialogStep
+        Return OnDialog(act, Function(f) f.lstTo.Items.Count > 0)
     End Function
 
     ''' <summary>A message box: check gets its text, then it is closed with OK.</summary>

@@ -19,6 +19,12 @@ Public Module Host
     Public Function Start(addInPath As String, currentUserAddress As String, mailFiles As String()) As Outlook.Application
         Dim app As New Outlook.Application(currentUserAddress)
         app.Mails.AddRange(mailFiles.Select(Function(f) Outlook.MailItem.FromFile(f, app.Session)))
+        ' As the VSTO runtime does, the add-in's own folder serves the assemblies it depends on, whatever their version.
+        AddHandler AppDomain.CurrentDomain.AssemblyResolve,
+            Function(sender, e)
+                Dim file = Path.Combine(Path.GetDirectoryName(Path.GetFullPath(addInPath)), New AssemblyName(e.Name).Name & ".dll")
+                Return If(IO.File.Exists(file), Assembly.LoadFrom(file), Nothing)
+            End Function
         Dim addInType = Assembly.LoadFrom(addInPath).GetTypes().First(Function(t) t.IsSubclassOf(GetType(Microsoft.Office.Tools.Outlook.OutlookAddInBase)))
         app.addIn = Activator.CreateInstance(addInType, New Microsoft.Office.Tools.Outlook.Factory, app)
         app.addIn.Start()

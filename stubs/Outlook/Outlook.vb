@@ -72,7 +72,7 @@ Namespace Microsoft.Office.Interop.Outlook
         Public ReadOnly Property PropertyAccessor As PropertyAccessor
         Friend ReadOnly smtp As String
 
-        Private Sub New(name As String, exchange As Boolean, smtp As String)
+        Friend Sub New(name As String, exchange As Boolean, smtp As String)
             Me.Name = If(name = "", smtp, name)
             Me.smtp = smtp
             Type = If(exchange, "EX", "SMTP")
@@ -133,6 +133,8 @@ Namespace Microsoft.Office.Interop.Outlook
             Me.session = session
             rawText = text.Trim()
             Name = rawText
+            ' Until it resolves, the entry holds the text as it was typed.
+            AddressEntry = New AddressEntry(rawText, False, rawText)
             Resolve()
         End Sub
 
