@@ -10,6 +10,9 @@ Public Module Host
             Console.Error.WriteLine("usage: mono OutlookHost.exe <add-in dll> <current user address> [mail file ...]")
             Environment.Exit(2)
         End If
+        ' As Office does, an add-in's unhandled error is shown and the host goes on.
+        AddHandler System.Windows.Forms.Application.ThreadException,
+            Sub(sender, e) MessageBox.Show(e.Exception.Message, "Add-in error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Dim app = Start(args(0), args(1), args.Skip(2).ToArray())
         System.Windows.Forms.Application.Run(app.ActiveExplorer)
     End Sub
