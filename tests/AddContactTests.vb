@@ -136,6 +136,9 @@ Public Class AddContactTests
             Assert.Equal(File.ReadAllBytes(Path.Combine(BaseDir, "mails", ".gitignore")), File.ReadAllBytes(Path.Combine(folder, "Attachment2.gitignore")))
         Next
         Assert.Empty(Kept("ACC-1005"))
+        ' A mail that was sent already is not sent again.
+        Assert.Equal("Ann Smith", app.Mails(0).Sender.Name)
+        Assert.False(inspector.IsDisposed)
     End Sub
 
     <Fact>

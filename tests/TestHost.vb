@@ -48,11 +48,6 @@ Public Module TestHost
     Public Const Password As String = "letmein"
     Public ReadOnly BaseDir As String = AppDomain.CurrentDomain.BaseDirectory
 
-    Sub New()
-        ' Settings live under $HOME/.mono/registry: the tests keep theirs in a folder of their own.
-        Environment.SetEnvironmentVariable("HOME", NewFolder())
-    End Sub
-
     Public Function NewFolder() As String
         Dim folder = Path.Combine(Path.GetTempPath(), "fendaZa.Tests", Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(folder)
