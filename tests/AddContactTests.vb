@@ -173,6 +173,24 @@ Public Class AddContactTests
     End Sub
 
     <Fact>
+    Public Sub ServiceErrorsWhileOpenAreReportedAndTheDialogStaysOpen()
+        AddFromExplorer(1,
+            OnAddContact(Sub(f)
+                             server.Stop()
+                             f.txtSearchPhrase.Text = "smith"
+                             f.btnSearch.PerformClick()
+                         End Sub),
+            OnMessage(Sub(text) Assert.NotEmpty(text)),
+            OnDialog(Of frmAddContact)(Sub(f)
+                                           Assert.Equal(Cursors.Default, f.Cursor)
+                                           Assert.Equal({"Dana Lee", "John Smith"}, Names(f.lstAccounts))
+                                           f.btnSave.PerformClick()
+                                       End Sub),
+            OnMessage(Sub(text) Assert.NotEmpty(text)),
+            OnDialog(Of frmAddContact)(Sub(f) f.btnCancel.PerformClick()))
+    End Sub
+
+    <Fact>
     Public Sub AWrongPasswordIsReportedAndTheDialogCloses()
         SaveSetting(fendaZa.My.Resources.PROG_ID, "Settings", "Password", "wrong")
         AddFromExplorer(1, OnMessage(Sub(text) Assert.Equal("Invalid database id or password", text)))

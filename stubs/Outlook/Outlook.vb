@@ -190,7 +190,7 @@ Namespace Microsoft.Office.Interop.Outlook
         End Sub
 
         Public Function ResolveAll() As Boolean
-            Return list.All(Function(r) r.Resolve())
+            Return list.Where(Function(r) Not r.Resolve()).Count() = 0
         End Function
 
         Public Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator
