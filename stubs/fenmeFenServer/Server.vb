@@ -168,8 +168,8 @@ Public Class Server
     Private Function AddEmail(email As OutlookIntegrationEmail, accounts As Account()) As String
         If email Is Nothing OrElse accounts Is Nothing OrElse accounts.Length = 0 Then Throw New ArgumentException("No account was given for the email.")
         Dim known = accounts.Select(Function(a) data.<account>.FirstOrDefault(Function(x) x.@ref = a.ref)).ToList()
-        Dim unknown = accounts.Where(Function(a, i) known(i) Is Nothing).Select(Function(a) a.ref).FirstOrDefault()
-        If known.Contains(Nothing) Then Throw New ArgumentException("Unknown account ref: " & unknown)
+        Dim unknown = known.IndexOf(Nothing)
+        If unknown >= 0 Then Throw New ArgumentException("Unknown account ref: " & accounts(unknown).ref)
         Dim subject = Encoding.UTF8.GetString(If(email.subject, {}))
         Dim attachments = If(email.attachments, {})
         Dim text = String.Join(Environment.NewLine, {"From: " & email.from, "To: " & email.to, "Cc: " & email.CC, "Bcc: " & email.BCC,
