@@ -9,7 +9,8 @@ Module Connection
 
     Private service As norriTixProxy.Service
 
-    ' Connect to fenmeFen with the kept settings, asking once for any that is empty
+    ' Connect to fenmeFen with the kept settings, asking once for any that is empty; what is typed is
+    ' kept once the service accepts the login, and a kept password that it refuses is forgotten
     Public Function initializeConnection(ByVal showErrors As Boolean) As Boolean
         criticalIssueOccurred = False
         If service Is Nothing Then
@@ -18,14 +19,15 @@ Module Connection
             service.CookieContainer = New System.Net.CookieContainer()
         End If
 
-        Dim serviceUrl As String = askForSetting("ServiceUrl", "fenmeFen service address:", service.Url)
+        Dim typed As New Dictionary(Of String, String)
+        Dim serviceUrl As String = askForSetting("ServiceUrl", "fenmeFen service address:", service.Url, typed)
         If serviceUrl = "" Then Return False
         service.Url = serviceUrl
 
-        Dim databaseId As String = askForSetting("DatabaseId", "fenmeFen database id:", "")
+        Dim databaseId As String = askForSetting("DatabaseId", "fenmeFen database id:", "", typed)
         If databaseId = "" Then Return False
 
-        Dim password As String = askForSetting("Password", "fenmeFen password:", "")
+        Dim password As String = askForSetting("Password", "fenmeFen password:", "", typed)
         If password = "" Then Return False
 
         Try
@@ -34,19 +36,27 @@ Module Connection
             request.password = password
             request.applicationContext = My.Resources.PROG_ID
             service.connect(request)
+            For Each setting In typed
+                Utils.saveRegistrySetting(setting.Key, setting.Value)
+            Next
             Return True
+        Catch ex As System.Web.Services.Protocols.SoapException
+            If Not typed.ContainsKey("Password") Then Utils.saveRegistrySetting("Password", "")
+            reportFailure(ex, showErrors)
+            Return False
         Catch ex As Exception
             reportFailure(ex, showErrors)
             Return False
         End Try
     End Function
 
-    ' Return the setting, asking for it with an InputBox when it is empty; an empty answer gives ""
-    Private Function askForSetting(ByVal name As String, ByVal prompt As String, ByVal defaultValue As String) As String
+    ' Return the setting, asking for it with an InputBox when it is empty; an empty answer gives "",
+    ' another is added to typed
+    Private Function askForSetting(ByVal name As String, ByVal prompt As String, ByVal defaultValue As String, ByVal typed As Dictionary(Of String, String)) As String
         Dim value As String = Utils.getRegistrySetting(name)
         If value = "" Then
             value = Trim(InputBox(prompt, My.Resources.EOI, defaultValue))
-            If value <> "" Then Utils.saveRegistrySetting(name, value)
+            If value <> "" Then typed(name) = value
         End If
         Return value
     End Function

@@ -14,8 +14,11 @@ Public Class AddContactTests
     End Function
 
     <Fact>
-    Public Sub FirstLoginAsksForTheSettingsAndKeepsThem()
+    Public Sub FirstLoginAsksForTheSettingsAndKeepsThemOnceAccepted()
         KeepSettings(Nothing)
+        AddFromExplorer(1, Answer(url), Answer(DatabaseId), Answer("wrong"), OnMessage())
+        Assert.Equal("", Utils.getRegistrySetting("ServiceUrl"))
+        Assert.Equal("", Utils.getRegistrySetting("Password"))
         AddFromExplorer(1,
             Answer(url, Sub(prompt) Assert.Contains("address", prompt)),
             Answer(DatabaseId, Sub(prompt) Assert.Contains("database id", prompt)),
@@ -191,15 +194,22 @@ Public Class AddContactTests
     End Sub
 
     <Fact>
-    Public Sub AWrongPasswordIsReportedAndTheDialogCloses()
+    Public Sub AKeptPasswordThatIsRefusedIsReportedAndAskedForAgain()
         SaveSetting(fendaZa.My.Resources.PROG_ID, "Settings", "Password", "wrong")
         AddFromExplorer(1, OnMessage(Sub(text) Assert.Equal("Invalid database id or password", text)))
+        AddFromExplorer(1, Answer(Password, Sub(prompt) Assert.Contains("password", prompt)),
+            OnAddContact(Sub(f)
+                             Assert.Equal({"Ann Smith"}, Names(f.lstAccountsChosen))
+                             f.btnCancel.PerformClick()
+                         End Sub))
+        Assert.Equal(Password, Utils.getRegistrySetting("Password"))
     End Sub
 
     <Fact>
     Public Sub AStoppedServiceIsReportedAndTheDialogCloses()
         server.Stop()
         AddFromExplorer(1, OnMessage(Sub(text) Assert.NotEmpty(text)))
+        Assert.Equal(Password, Utils.getRegistrySetting("Password"))
     End Sub
 End Class
 
