@@ -77,15 +77,15 @@ Public Class AddContactTests
     Public Sub SearchesAccountsByNameAddressAndExactName()
         AddFromExplorer(1, OnAddContact(
             Sub(f)
-                Dim search = Function(phrase As String) As String()
+                Dim search = Function(phrase As String) As ListBox
                                  f.txtSearchPhrase.Text = phrase
                                  f.btnSearch.PerformClick()
-                                 Return Texts(f.lstAccounts)
+                                 Return f.lstAccounts
                              End Function
-                Assert.Equal({"Ann Smith", "John Smith"}, search("smith").Select(Function(t) t.Split("<"c)(0).Trim()))
-                Assert.Equal({"Bob Jones <bob.jones@example.net> " & vbTab & "ACC-1003"}, search("BOB.jones@example.net"))
-                Assert.Equal({"John Smith"}, search("""John Smith""").Select(Function(t) t.Split("<"c)(0).Trim()))
-                Assert.Equal({fendaZa.My.Resources.NO_ITEMS_FOUND}, search("nobody"))
+                Assert.Equal({"Ann Smith", "John Smith"}, Names(search("smith")))
+                Assert.Equal({"Bob Jones <bob.jones@example.net> " & vbTab & "ACC-1003"}, Texts(search("BOB.jones@example.net")))
+                Assert.Equal({"John Smith"}, Names(search("""John Smith""")))
+                Assert.Equal({fendaZa.My.Resources.NO_ITEMS_FOUND}, Texts(search("nobody")))
                 f.btnCancel.PerformClick()
             End Sub))
     End Sub
