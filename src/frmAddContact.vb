@@ -135,8 +135,8 @@ Friend Class frmAddContact
             ' Unresolved recipients are skipped and never searched.
             If mailItem.Recipients.Item(j).Resolved Then              ' NOTE RESOLUTION IS NOT POSSIBLE FOR ALL RECIPIENTS IN THE GAL IN SOME COMPANIES
                 sCurrentAddress = Utils.GetSMPTForAddressEntry(mailItem.Recipients.Item(j).AddressEntry)
-                ' The duplicate check is a substring test on the joined list, not an exact match.
-                If InStr(sRecipient, sCurrentAddress) = 0 Then
+                ' The duplicate check is an exact match against the addresses already joined.
+                If Array.IndexOf(Split(sRecipient, "; "), sCurrentAddress) < 0 Then
                     If sRecipient <> "" Then
                         sRecipient &= "; "
                     End If
@@ -145,7 +145,7 @@ Friend Class frmAddContact
             End If
         Next j
 
-        If InStr(sRecipient, sCurrentOutlookUserAddress) = 0 Then
+        If Array.IndexOf(Split(sRecipient, "; "), sCurrentOutlookUserAddress) < 0 Then
             ' Appending " " before Trim turns a Nothing string into "", so empty or missing
             ' addresses are never added.
             If Trim(sCurrentOutlookUserAddress & " ") = "" Then
@@ -155,7 +155,7 @@ Friend Class frmAddContact
             End If
         End If
 
-        If InStr(sRecipient, sSenderSMTP) = 0 Then
+        If Array.IndexOf(Split(sRecipient, "; "), sSenderSMTP) < 0 Then
             If Trim(sSenderSMTP & " ") = "" Then
             Else
                 If sRecipient <> "" Then sRecipient &= "; "
@@ -247,11 +247,11 @@ Friend Class frmAddContact
         If criticalIssueOccurred Then Exit Sub
 
         For j = LBound(tempAccounts) To UBound(tempAccounts)
-            ' The first search result becomes the stored list; later results are appended one by
-            ' one.
+            ' The first search's results become the stored list; later searches' results are
+            ' appended one by one.
             If IsNothing(allReturnedAccounts) Then
                 allReturnedAccounts = tempAccounts
-                GoTo adding_ok
+                Exit For
             End If
 
             ReDim Preserve allReturnedAccounts(UBound(allReturnedAccounts) + 1)
@@ -265,7 +265,7 @@ adding_ok:
             ' A phrase wrapped in double quotes keeps only exact name matches, ignoring case. For
             ' example "Main Library" with quotes, 14 characters, gives Mid(text, 2, 12) = Main
             ' Library.
-            If Strings.Left(txtSearchPhrase.Text, 1) = Chr(34) And Strings.Right(txtSearchPhrase.Text, 1) = Chr(34) Then
+            If Len(txtSearchPhrase.Text) > 1 And Strings.Left(txtSearchPhrase.Text, 1) = Chr(34) And Strings.Right(txtSearchPhrase.Text, 1) = Chr(34) Then
                 If UCase(tempAccounts(j).name) = UCase(Mid(txtSearchPhrase.Text, 2, Len(txtSearchPhrase.Text) - 2)) Then
                     lstAccounts.Items.Add(accountCarrierObject)
                 End If
@@ -288,7 +288,8 @@ adding_ok:
 
         added = lstAccounts.SelectedItem
 
-        If lstAccounts.Items.Count = 0 Or IsNothing(added) Then Exit Sub
+        ' The "no items found" placeholder is text, not an account, and is never added.
+        If lstAccounts.Items.Count = 0 Or Not TypeOf added Is AccountCarrier Then Exit Sub
         ' Moves the item between lists without ever listing it twice in the target.
         If lstAccountsChosen.Items.Contains(added) = False Then
             lstAccountsChosen.Items.Add(added)
@@ -337,7 +338,7 @@ adding_ok:
             Exit Sub
         End If
 
-        If cbContactMethod.Text = "" Then
+        If cbContactMethod.SelectedItem Is Nothing Then
             MsgBox("Please choose a Contact Method", MsgBoxStyle.Exclamation, My.Resources.EOI)
             Exit Sub
         End If
@@ -373,12 +374,10 @@ adding_ok:
                     sTempFileName = ""
 
                     ' Re-scans the mail's attachments to find which one produced this list label.
-                    ' The running number only counts attachments whose FileName and DisplayName
-                    ' both contain a dot.
+                    ' The running number counts every attachment, as the labels do.
                     For tempAttachmentCount As Int16 = 1 To mailItem.Attachments.Count
                         tempString = mailItem.Attachments(tempAttachmentCount).FileName
                         If Err.Number <> 0 Then Continue For
-                        If (InStr(mailItem.Attachments(tempAttachmentCount).FileName, ".") <> 0 And InStr(1, mailItem.Attachments(tempAttachmentCount).DisplayName, ".") <> 0) Then
                             If Err.Number = 0 Then
                                 If Strings.Left(mailItem.Attachments(tempAttachmentCount).FileName, 1) <> "." Then
                                     actualIndexOfSelectedAttachment += 1
@@ -401,7 +400,6 @@ adding_ok:
                                 End If
 
                             End If
-                        End If
 
                     Next
 
@@ -431,8 +429,9 @@ adding_ok:
 
                         ' sTempFileName stays "" when no attachment matched the label, so the slot
                         ' just added is given back.
-                        If InStr(sTempFileName, ".") = 0 Then
+                        If sTempFileName = "" Then
                             counter2 -= 1                                           ' ATTACHMENT DID NOT EXIST
+                            ReDim Preserve oiEmail.attachments(counter2 - 1)
                         Else
                             ' Timer * 100 is hundredths of a second since midnight, so repeated
                             ' saves get distinct temp names; for example Timer 3600.25 gives
@@ -459,7 +458,7 @@ adding_ok:
                             ' delete it.
                             SetAttr(fileName, FileAttribute.Normal)
                             Kill(fileName)
-                            .attachments(j) = tempAttachment
+                            .attachments(counter2 - 1) = tempAttachment
                         End If
                     End If
                 Next j
@@ -515,6 +514,7 @@ adding_ok:
         ' width of 55 and text of 28 gives X = 55 - 35 = 20.
         drawPoint.X = imgHelp.Width - (5.0F * stringSize.Width) / 4
         e.Graphics.DrawString(drawString, drawFont, Brushes.Black, drawPoint)
+        drawFont.Dispose()
     End Sub
 
 End Class

@@ -91,7 +91,7 @@ Friend Class frmSearch
                 If criticalIssueOccurred Then
                     GoTo LeaveSub
                 End If
-                If Strings.Left(txtSearchPhrase.Text, 1) = """" And Strings.Right(txtSearchPhrase.Text, 1) = """" Then
+                If txtSearchPhrase.TextLength > 1 And Strings.Left(txtSearchPhrase.Text, 1) = """" And Strings.Right(txtSearchPhrase.Text, 1) = """" Then
                     'do an exact name match
                     If accounts IsNot Nothing Then
                         For Each acct In accounts
@@ -249,6 +249,7 @@ LeaveSub:
             ' example, width 55 and text width 28 give X = 55 - 35 = 20.
             aPoint.X = Me.imgHelp.Width - (5.0F * aSize.Width / 4.0F)
             e.Graphics.DrawString(aString, aFont, System.Drawing.Brushes.Black, aPoint)
+            aFont.Dispose()
 
         End Sub
     End Class

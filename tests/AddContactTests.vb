@@ -43,6 +43,7 @@ Public Class AddContactTests
         AddFromExplorer(1, OnAddContact(
             Sub(f)
                 Assert.Equal("Version " & fendaZa.My.Resources.CURRENT_VERSION, f.lblVersion.Text)
+                Assert.Same(f.statusStrip, f.statusBar.Owner)
                 Assert.Equal({"Email", "Letter", "Phone"}, f.cbContactMethod.Items.Cast(Of Object).Select(Function(i) i.ToString()))
                 Assert.Equal("Email", f.cbContactMethod.Text)
                 ' A received mail: the sender's account is chosen; the recipients' (an Exchange one too) are offered.
@@ -86,6 +87,10 @@ Public Class AddContactTests
                 Assert.Equal({"Bob Jones <bob.jones@example.net> " & vbTab & "ACC-1003"}, Texts(search("BOB.jones@example.net")))
                 Assert.Equal({"John Smith"}, Names(search("""John Smith""")))
                 Assert.Equal({fendaZa.My.Resources.NO_ITEMS_FOUND}, Texts(search("nobody")))
+                ' The placeholder is no account to choose.
+                f.lstAccounts.SelectedIndex = 0
+                f.btnAdd.PerformClick()
+                Assert.Equal({"Ann Smith"}, Names(f.lstAccountsChosen))
                 f.btnCancel.PerformClick()
             End Sub))
     End Sub
@@ -145,6 +150,21 @@ Public Class AddContactTests
     End Sub
 
     <Fact>
+    Public Sub AnAttachmentWithoutADotIsSentWithTheOnesAfterIt()
+        Dim folder = NewFolder()
+        File.WriteAllText(Path.Combine(folder, "agenda"), "1. Budget")
+        File.Copy(Path.Combine(BaseDir, "mails", "budget.csv"), Path.Combine(folder, "budget.csv"))
+        File.WriteAllLines(Path.Combine(folder, "mail.txt"), {"From: Ann Smith <ann.smith@example.org>", "Subject: Minutes", "Sent: yes", "Attach: agenda", "Attach: budget.csv"})
+        Microsoft.Office.Interop.Outlook.MailItem.FromFile(Path.Combine(folder, "mail.txt"), app.Session).Display()
+        Drive(Sub() Click(app.ActiveInspector, "Add to fenmeFen"),
+              OnAddContact(Sub(f) f.btnSave.PerformClick()),
+              OnMessage(Sub(text) Assert.Equal("Email 'Minutes' added to 1 account: Ann Smith", text)))
+        Dim saved = Kept("ACC-1001").Single()
+        Assert.Equal("1. Budget", File.ReadAllText(Path.Combine(saved, "agenda")))
+        Assert.Equal(File.ReadAllBytes(Path.Combine(folder, "budget.csv")), File.ReadAllBytes(Path.Combine(saved, "budget.csv")))
+    End Sub
+
+    <Fact>
     Public Sub MakeDefaultKeepsTheContactMethodForTheNextTime()
         AddFromExplorer(1, OnAddContact(Sub(f)
                                             f.cbContactMethod.SelectedIndex = 2
@@ -158,7 +178,7 @@ Public Class AddContactTests
     End Sub
 
     <Fact>
-    Public Sub SaveWithoutAccountAndSearchWithoutPhraseSayWhy()
+    Public Sub SaveWithoutAccountOrContactMethodAndSearchWithoutPhraseSayWhy()
         AddFromExplorer(1,
             OnAddContact(Sub(f)
                              f.lstAccountsChosen.SelectedIndex = 0
@@ -166,6 +186,15 @@ Public Class AddContactTests
                              f.btnSave.PerformClick()
                          End Sub),
             OnMessage(Sub(text) Assert.Equal("Choose at least one Account!", text)),
+            OnAddContact(Sub(f)
+                             f.lstAccounts.SelectedIndex = 0
+                             f.btnAdd.PerformClick()
+                             ' A method typed in, not chosen from the list.
+                             f.cbContactMethod.SelectedIndex = -1
+                             f.cbContactMethod.Text = "Fax"
+                             f.btnSave.PerformClick()
+                         End Sub),
+            OnMessage(Sub(text) Assert.Equal("Please choose a Contact Method", text)),
             OnAddContact(Sub(f)
                              f.txtSearchPhrase.Text = "  "
                              f.btnSearch.PerformClick()
