@@ -256,7 +256,6 @@ Friend Class frmAddContact
 
             ReDim Preserve allReturnedAccounts(UBound(allReturnedAccounts) + 1)
             allReturnedAccounts(UBound(allReturnedAccounts)) = tempAccounts(j)
-adding_ok:
         Next j
 
         lstAccounts.Items.Clear()
