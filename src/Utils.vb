@@ -35,12 +35,10 @@ Module Utils
 
     Function GetCurrentOutlookUserAE() As Outlook.AddressEntry
         Dim olApp As Outlook.Application = Globals.ThisAddIn.Application
-        Dim nms As Outlook.NameSpace = olApp.Session
-        Dim currentUser As Outlook.AddressEntry = nms.CurrentUser.AddressEntry
-        Return currentUser
+        Return olApp.Session.CurrentUser.AddressEntry
     End Function
 
-    Function GetSMPTForAddressEntry(ByVal anAddressEntry As Outlook.AddressEntry) As String
+    Function GetSMTPForAddressEntry(ByVal anAddressEntry As Outlook.AddressEntry) As String
         Dim ans As String
         Select Case anAddressEntry.Type
             Case "SMTP"
@@ -129,10 +127,8 @@ Module Utils
 
     ' Return the value of a registry setting by its name
     Public Function getRegistrySetting(ByRef name As String) As String
-        Dim s As String
         ' A missing setting comes back as an empty string, and surrounding spaces are dropped.
-        s = Trim(GetSetting(My.Resources.PROG_ID, "Settings", name, ""))
-        Return s
+        Return Trim(GetSetting(My.Resources.PROG_ID, "Settings", name, ""))
     End Function
 
     ' Save a registry setting value by its name
@@ -142,9 +138,7 @@ Module Utils
 
     ' convert an account object to string representation
     Public Function convertAccountToString(ByRef acc As norriTixProxy.Account) As String
-        Dim s As String
-        s = acc.name + " " + "<" + acc.email + ">" + " " + vbTab + acc.ref
-        Return s
+        Return acc.name + " " + "<" + acc.email + ">" + " " + vbTab + acc.ref
     End Function
 
     ' get the temp dir and make sure it ends in a DirSeparator char

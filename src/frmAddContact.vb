@@ -105,7 +105,7 @@ Friend Class frmAddContact
         sCurrentOutlookUserAddress = LCase(sCurrentOutlookUserAddress)
 
         If mailItem.Sender IsNot Nothing Then                                                         'GET THE SMTP EQUIVALENT OF SENDER
-            sSenderSMTP = LCase(Utils.GetSMPTForAddressEntry(mailItem.Sender))
+            sSenderSMTP = LCase(Utils.GetSMTPForAddressEntry(mailItem.Sender))
         End If
 
         ' Sender and current user fall back on each other, so if either is known both are
@@ -134,7 +134,7 @@ Friend Class frmAddContact
         For j = 1 To mailItem.Recipients.Count
             ' Unresolved recipients are skipped and never searched.
             If mailItem.Recipients.Item(j).Resolved Then              ' NOTE RESOLUTION IS NOT POSSIBLE FOR ALL RECIPIENTS IN THE GAL IN SOME COMPANIES
-                sCurrentAddress = Utils.GetSMPTForAddressEntry(mailItem.Recipients.Item(j).AddressEntry)
+                sCurrentAddress = Utils.GetSMTPForAddressEntry(mailItem.Recipients.Item(j).AddressEntry)
                 ' The duplicate check is an exact match against the addresses already joined.
                 If Array.IndexOf(Split(sRecipient, "; "), sCurrentAddress) < 0 Then
                     If sRecipient <> "" Then

@@ -54,7 +54,7 @@ Friend Class frmSearch
                 ' Outlook recipient collections are 1-based.
                 For i = 1 To curMail.Recipients.Count
                     Dim name As String = curMail.Recipients.Item(i).Name
-                    Dim email As String = GetSMPTForAddressEntry(curMail.Recipients.Item(i).AddressEntry)
+                    Dim email As String = GetSMTPForAddressEntry(curMail.Recipients.Item(i).AddressEntry)
 
                     ' These values match OlMailRecipientType: 1 To, 2 CC, 3 BCC.
                     Select Case curMail.Recipients.Item(i).Type

@@ -46,9 +46,9 @@ Public Class HostTests
     <Fact>
     Public Sub SmtpAddressOfSmtpAndExchangeEntries()
         Dim received = app.Mails(0)
-        Assert.Equal("dana.lee@fendaza.example", fendaZa.Utils.GetSMPTForAddressEntry(received.Recipients(1).AddressEntry))
+        Assert.Equal("dana.lee@fendaza.example", fendaZa.Utils.GetSMTPForAddressEntry(received.Recipients(1).AddressEntry))
         Assert.Equal("EX", received.Recipients(2).AddressEntry.Type)
-        Assert.Equal("john.smith@example.org", fendaZa.Utils.GetSMPTForAddressEntry(received.Recipients(2).AddressEntry))
+        Assert.Equal("john.smith@example.org", fendaZa.Utils.GetSMTPForAddressEntry(received.Recipients(2).AddressEntry))
     End Sub
 
     <Fact>
