@@ -324,12 +324,12 @@ Friend Class frmAddContact
 
     Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
         Dim j As Int16, tempByte As Byte
-        Dim fileName As String = "", norriTixActionString As String = "", tempString As String = "", mimeTypeString As String = ""
-        Dim counter1 As Integer, counter2 As Integer, counter3 As Int16
+        Dim fileName As String = "", fileExtension As String = "", tempString As String = "", mimeTypeString As String = ""
+        Dim byteIndex As Integer, sentAttachmentCount As Integer, counter3 As Int16
         Dim actualIndexOfSelectedAttachment As Short
-        Dim result As Short
+        Dim matchedAttachmentIndex As Short
         Dim sTempFileName As String
-        Dim allCChosenAcc() As norriTixProxy.Account
+        Dim allChosenAccounts() As norriTixProxy.Account
 
         Dim oiEmail As New norriTixProxy.OutlookIntegrationEmail
         If lstAccountsChosen.Items.Count < 1 Then
@@ -374,26 +374,26 @@ Friend Class frmAddContact
 
                     ' Re-scans the mail's attachments to find which one produced this list label.
                     ' The running number counts every attachment, as the labels do.
-                    For tempAttachmentCount As Int16 = 1 To mailItem.Attachments.Count
-                        tempString = mailItem.Attachments(tempAttachmentCount).FileName
+                    For attachmentIndex As Int16 = 1 To mailItem.Attachments.Count
+                        tempString = mailItem.Attachments(attachmentIndex).FileName
                         If Err.Number <> 0 Then Continue For
                             If Err.Number = 0 Then
-                                If Strings.Left(mailItem.Attachments(tempAttachmentCount).FileName, 1) <> "." Then
+                                If Strings.Left(mailItem.Attachments(attachmentIndex).FileName, 1) <> "." Then
                                     actualIndexOfSelectedAttachment += 1
-                                    Dim inTempString As String = actualIndexOfSelectedAttachment & ") " & mailItem.Attachments(tempAttachmentCount).FileName
-                                    If inTempString <> lstAttachments.Items(j).ToString Then Continue For
-                                    sTempFileName = mailItem.Attachments(tempAttachmentCount).FileName
-                                    result = tempAttachmentCount
+                                    Dim attachmentLabel As String = actualIndexOfSelectedAttachment & ") " & mailItem.Attachments(attachmentIndex).FileName
+                                    If attachmentLabel <> lstAttachments.Items(j).ToString Then Continue For
+                                    sTempFileName = mailItem.Attachments(attachmentIndex).FileName
+                                    matchedAttachmentIndex = attachmentIndex
                                     Exit For
                                 Else
                                     actualIndexOfSelectedAttachment += 1
                                     ' Rebuilds the dot-name label with the running number and
                                     ' uploads under the prefixed name, so ".keep" at position 3 is
                                     ' sent as "Attachment3.keep".
-                                    Dim inTempString As String = actualIndexOfSelectedAttachment & ") Attachment" & actualIndexOfSelectedAttachment & mailItem.Attachments(tempAttachmentCount).FileName
-                                    If inTempString = lstAttachments.Items(j).ToString Then
-                                        sTempFileName = "Attachment" & actualIndexOfSelectedAttachment & mailItem.Attachments(tempAttachmentCount).FileName
-                                        result = tempAttachmentCount
+                                    Dim attachmentLabel As String = actualIndexOfSelectedAttachment & ") Attachment" & actualIndexOfSelectedAttachment & mailItem.Attachments(attachmentIndex).FileName
+                                    If attachmentLabel = lstAttachments.Items(j).ToString Then
+                                        sTempFileName = "Attachment" & actualIndexOfSelectedAttachment & mailItem.Attachments(attachmentIndex).FileName
+                                        matchedAttachmentIndex = attachmentIndex
                                         Exit For
                                     End If
                                 End If
@@ -403,20 +403,20 @@ Friend Class frmAddContact
                     Next
 
                     If Err.Number = 0 Then
-                        counter2 += 1
-                        ReDim Preserve oiEmail.attachments(counter2 - 1)
+                        sentAttachmentCount += 1
+                        ReDim Preserve oiEmail.attachments(sentAttachmentCount - 1)
                         Dim tempAttachment As New norriTixProxy.Attachment()
                         tempAttachment.filename = sTempFileName
                         ' Walks suffixes from the end, so the first one starting with "." holds
                         ' the last dot. For example "report.final.pdf" gives ".pdf".
                         For counter3 = 1 To Len(sTempFileName)                   ' FIND ATTACHMENT EXTENSION
                             If Strings.Left(Strings.Right(sTempFileName, counter3), 1) = "." Then
-                                norriTixActionString = Strings.Right(sTempFileName, counter3)
+                                fileExtension = Strings.Right(sTempFileName, counter3)
                                 Exit For
                             End If
                         Next counter3
 
-                        If Strings.Left(norriTixActionString, 1) = "." Then                ' IF FILE EXTENSION WAS SUCCESSFULLY RETRIEVED
+                        If Strings.Left(fileExtension, 1) = "." Then                ' IF FILE EXTENSION WAS SUCCESSFULLY RETRIEVED
                             If Not String.IsNullOrEmpty(mimeTypeString) Then
                                 tempAttachment.mimeType = mimeTypeString         ' THE RECIPIENT APPLICATION DICTATES THE APPLICATION WITH WHICH THIS FILE OPENS FROM FENMEFEN
                             Else
@@ -429,8 +429,8 @@ Friend Class frmAddContact
                         ' sTempFileName stays "" when no attachment matched the label, so the slot
                         ' just added is given back.
                         If sTempFileName = "" Then
-                            counter2 -= 1                                           ' ATTACHMENT DID NOT EXIST
-                            ReDim Preserve oiEmail.attachments(counter2 - 1)
+                            sentAttachmentCount -= 1                                           ' ATTACHMENT DID NOT EXIST
+                            ReDim Preserve oiEmail.attachments(sentAttachmentCount - 1)
                         Else
                             ' Timer * 100 is hundredths of a second since midnight, so repeated
                             ' saves get distinct temp names; for example Timer 3600.25 gives
@@ -438,15 +438,15 @@ Friend Class frmAddContact
                             fileName = Utils.getTempDir() & "eoi_" & DateAndTime.Timer * 100 & "_" & sTempFileName
                             ' The attachment bytes are only reachable by writing the file to disk
                             ' and reading it back.
-                            mailItem.Attachments(result).SaveAsFile(fileName)
+                            mailItem.Attachments(matchedAttachmentIndex).SaveAsFile(fileName)
                             counter3 = FreeFile()
                             FileOpen(counter3, fileName, OpenMode.Binary)
                             If FileLen(fileName) > 0 Then
                                 ReDim tempAttachment.fileContent(FileLen(fileName) - 1)
-                                For counter1 = 0 To UBound(tempAttachment.fileContent)
+                                For byteIndex = 0 To UBound(tempAttachment.fileContent)
                                     FileGet(counter3, tempByte)
-                                    tempAttachment.fileContent(counter1) = tempByte
-                                Next counter1
+                                    tempAttachment.fileContent(byteIndex) = tempByte
+                                Next byteIndex
                             Else
                                 ' A zero-length file is sent as a single zero byte, so fileContent
                                 ' is never an empty array.
@@ -457,7 +457,7 @@ Friend Class frmAddContact
                             ' delete it.
                             SetAttr(fileName, FileAttribute.Normal)
                             Kill(fileName)
-                            .attachments(counter2 - 1) = tempAttachment
+                            .attachments(sentAttachmentCount - 1) = tempAttachment
                         End If
                     End If
                 Next j
@@ -465,10 +465,10 @@ Friend Class frmAddContact
         End With
         '-------------------------------------- sending to attachments array-------------------------
 
-        ReDim allCChosenAcc(lstAccountsChosen.Items.Count - 1)
+        ReDim allChosenAccounts(lstAccountsChosen.Items.Count - 1)
         For j = 0 To lstAccountsChosen.Items.Count - 1
             Dim accountCarrierObject As AccountCarrier = CType(lstAccountsChosen.Items(j), AccountCarrier)
-            allCChosenAcc(j) = accountCarrierObject.AccountObject
+            allChosenAccounts(j) = accountCarrierObject.AccountObject
         Next j
 
         '-------------------------------------sending the array of accounts---------------------------
@@ -481,7 +481,7 @@ Friend Class frmAddContact
             oiEmail.attachments = oiAttachments
         End If
 
-        Dim resultString As String = addContact(oiEmail, allCChosenAcc)
+        Dim resultString As String = addContact(oiEmail, allChosenAccounts)
         Cursor = Cursors.Default
         statusBar.Text = ""
         ' On a critical issue the dialog stays open and no result is shown.
