@@ -56,16 +56,12 @@ Friend Class frmSearch
                     Dim name As String = curMail.Recipients.Item(i).Name
                     Dim email As String = GetSMTPForAddressEntry(curMail.Recipients.Item(i).AddressEntry)
 
-                    ' These values match OlMailRecipientType: 1 To, 2 CC, 3 BCC.
                     Select Case curMail.Recipients.Item(i).Type
-                        Case 1
-                            'Outlook.OlMailRecipientType.olTo
+                        Case Outlook.OlMailRecipientType.olTo
                             lstTo.Items.Add(name & " <" & email & ">")
-                        Case 2
-                            'Outlook.OlMailRecipientType.olCC
+                        Case Outlook.OlMailRecipientType.olCC
                             lstCC.Items.Add(name & " <" & email & ">")
-                        Case 3
-                            'Outlook.OlMailRecipientType.olBCC
+                        Case Outlook.OlMailRecipientType.olBCC
                             lstBCC.Items.Add(name & " <" & email & ">")
                         Case Else
                             MsgBox("Unknown Type")
@@ -89,7 +85,7 @@ Friend Class frmSearch
                 End If
                 ' Returns without touching the grid, so the previous results stay.
                 If criticalIssueOccurred Then
-                    GoTo LeaveSub
+                    Exit Sub
                 End If
                 If txtSearchPhrase.TextLength > 1 And Strings.Left(txtSearchPhrase.Text, 1) = """" And Strings.Right(txtSearchPhrase.Text, 1) = """" Then
                     'do an exact name match
@@ -113,8 +109,6 @@ Friend Class frmSearch
 
 
             Me.Cursor = Cursors.Default
-
-LeaveSub:
         End Sub
 
         Private Sub populateSearchGrid(ByVal accounts() As norriTixProxy.Account)

@@ -11,6 +11,12 @@ Namespace Microsoft.Office.Interop.Outlook
         olShowToCcBcc = 3
     End Enum
 
+    Public Enum OlMailRecipientType
+        olTo = 1
+        olCC = 2
+        olBCC = 3
+    End Enum
+
     Public Class Application
         Implements IServiceProvider
 
