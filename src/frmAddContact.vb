@@ -328,7 +328,7 @@ Friend Class frmAddContact
         Dim byteIndex As Integer, sentAttachmentCount As Integer, counter3 As Int16
         Dim actualIndexOfSelectedAttachment As Short
         Dim matchedAttachmentIndex As Short
-        Dim sTempFileName As String
+        Dim sAttachmentName As String
         Dim allChosenAccounts() As norriTixProxy.Account
 
         Dim oiEmail As New norriTixProxy.OutlookIntegrationEmail
@@ -370,7 +370,7 @@ Friend Class frmAddContact
 
                 For j = 0 To lstAttachments.Items.Count - 1
                     actualIndexOfSelectedAttachment = 0
-                    sTempFileName = ""
+                    sAttachmentName = ""
 
                     ' Re-scans the mail's attachments to find which one produced this list label.
                     ' The running number counts every attachment, as the labels do.
@@ -382,7 +382,7 @@ Friend Class frmAddContact
                                     actualIndexOfSelectedAttachment += 1
                                     Dim attachmentLabel As String = actualIndexOfSelectedAttachment & ") " & mailItem.Attachments(attachmentIndex).FileName
                                     If attachmentLabel <> lstAttachments.Items(j).ToString Then Continue For
-                                    sTempFileName = mailItem.Attachments(attachmentIndex).FileName
+                                    sAttachmentName = mailItem.Attachments(attachmentIndex).FileName
                                     matchedAttachmentIndex = attachmentIndex
                                     Exit For
                                 Else
@@ -392,7 +392,7 @@ Friend Class frmAddContact
                                     ' sent as "Attachment3.keep".
                                     Dim attachmentLabel As String = actualIndexOfSelectedAttachment & ") Attachment" & actualIndexOfSelectedAttachment & mailItem.Attachments(attachmentIndex).FileName
                                     If attachmentLabel = lstAttachments.Items(j).ToString Then
-                                        sTempFileName = "Attachment" & actualIndexOfSelectedAttachment & mailItem.Attachments(attachmentIndex).FileName
+                                        sAttachmentName = "Attachment" & actualIndexOfSelectedAttachment & mailItem.Attachments(attachmentIndex).FileName
                                         matchedAttachmentIndex = attachmentIndex
                                         Exit For
                                     End If
@@ -406,12 +406,12 @@ Friend Class frmAddContact
                         sentAttachmentCount += 1
                         ReDim Preserve oiEmail.attachments(sentAttachmentCount - 1)
                         Dim tempAttachment As New norriTixProxy.Attachment()
-                        tempAttachment.filename = sTempFileName
+                        tempAttachment.filename = sAttachmentName
                         ' Walks suffixes from the end, so the first one starting with "." holds
                         ' the last dot. For example "report.final.pdf" gives ".pdf".
-                        For counter3 = 1 To Len(sTempFileName)                   ' FIND ATTACHMENT EXTENSION
-                            If Strings.Left(Strings.Right(sTempFileName, counter3), 1) = "." Then
-                                fileExtension = Strings.Right(sTempFileName, counter3)
+                        For counter3 = 1 To Len(sAttachmentName)                   ' FIND ATTACHMENT EXTENSION
+                            If Strings.Left(Strings.Right(sAttachmentName, counter3), 1) = "." Then
+                                fileExtension = Strings.Right(sAttachmentName, counter3)
                                 Exit For
                             End If
                         Next counter3
@@ -426,16 +426,16 @@ Friend Class frmAddContact
                             tempAttachment.mimeType = "application/octet-stream"  ' IN CASE THE FILE EXTENSION CANNOT BE RETRIEVED LOCALLY WE SET THE MIMETYPE TO THE CORRECT DEFAULT VALUE
                         End If
 
-                        ' sTempFileName stays "" when no attachment matched the label, so the slot
+                        ' sAttachmentName stays "" when no attachment matched the label, so the slot
                         ' just added is given back.
-                        If sTempFileName = "" Then
+                        If sAttachmentName = "" Then
                             sentAttachmentCount -= 1                                           ' ATTACHMENT DID NOT EXIST
                             ReDim Preserve oiEmail.attachments(sentAttachmentCount - 1)
                         Else
                             ' Timer * 100 is hundredths of a second since midnight, so repeated
                             ' saves get distinct temp names; for example Timer 3600.25 gives
                             ' "eoi_360025_report.pdf".
-                            fileName = Utils.getTempDir() & "eoi_" & DateAndTime.Timer * 100 & "_" & sTempFileName
+                            fileName = Utils.getTempDir() & "eoi_" & DateAndTime.Timer * 100 & "_" & sAttachmentName
                             ' The attachment bytes are only reachable by writing the file to disk
                             ' and reading it back.
                             mailItem.Attachments(matchedAttachmentIndex).SaveAsFile(fileName)
